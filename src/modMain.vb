@@ -13,7 +13,7 @@ Module modMain
 
         ' Screen pixels land offset by vfnDecalage on both axes, leaving that border round the
         ' capture; the bitmap is enlarged by twice the offset to hold it.
-        vGr.CopyFromScreen(0, 0, vfnDecalage, vfnDecalage, vBmp.Size)
+        vGr.CopyFromScreen(0, 0, vfnDecalage, vfnDecalage, vEcran.Size)
 
         vGr.Dispose()
         Return vBmp
@@ -110,7 +110,7 @@ L0:
 
         Dim vColor As New Color
         vColor = System.Drawing.ColorTranslator.FromOle(vfnCouleur)
-        fnMajCouleurs(vColor, 50, 50)
+        fnChoixRGB(vColor.R, vColor.G, vColor.B)
 
 L0:
         Exit Sub
@@ -121,7 +121,26 @@ L0:
 
         Dim vColor As New Color
         vColor = System.Drawing.ColorTranslator.FromHtml(vfnCouleur)
-        fnMajCouleurs(vColor, 50, 50)
+        fnChoixRGB(vColor.R, vColor.G, vColor.B)
+
+L0:
+        Exit Sub
+    End Sub
+
+    ''' <summary>
+    ''' The answer's first line is the latest version (100 for 1.0.0), its second line the
+    ''' download page.
+    ''' </summary>
+    Public Sub fnLiveUpdate(ByVal vfnVersion As Integer)
+        On Error GoTo L0
+
+        Dim vLignes() As String = Split(Replace(New System.Net.WebClient().DownloadString(My.Settings.UrlLiveUpdate), vbCr, ""), vbLf)
+
+        If CInt(vLignes(0)) > vfnVersion Then
+            If MsgBox("Une nouvelle version est disponible." & vbCrLf & "Voulez-vous ouvrir la page de téléchargement ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Mise à jour") = MsgBoxResult.Yes Then
+                Process.Start(vLignes(1))
+            End If
+        End If
 
 L0:
         Exit Sub

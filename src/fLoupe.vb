@@ -1,0 +1,3 @@
+Public Class fLoupe
+
+End Class
