@@ -50,20 +50,36 @@ Public Class TestsCoolPixBar
         fnAttendre(300)
     End Sub
 
-    ''' <summary>Runs vAction on the modal dialog that the next call opens, once it shows.</summary>
+    ''' <summary>Runs vAction on each modal dialog that shows during the test.</summary>
     Private Sub fnPendantDialogue(ByVal vAction As Action(Of Form))
         Dim vTimer As New Timer With {.Interval = 200}
         vAutres.Add(vTimer)
         AddHandler vTimer.Tick, Sub()
                                     For Each vDialogue As Form In Application.OpenForms
                                         If vDialogue.Modal And vDialogue.Visible Then
-                                            vTimer.Dispose()
                                             vAction(vDialogue)
                                             Exit Sub
                                         End If
                                     Next
                                 End Sub
         vTimer.Start()
+    End Sub
+
+    ''' <summary>Answers each request with vReponse and notes the paths asked.</summary>
+    Private Sub fnServeur(ByVal vReponse As String, ByVal vDemandes As List(Of String))
+        Dim vServeur As New Net.HttpListener
+        vServeur.Prefixes.Add("http://127.0.0.1:48123/")
+        vServeur.Start()
+        vAutres.Add(vServeur)
+        Task.Run(Sub()
+                     Do
+                         Dim vContexte As Net.HttpListenerContext = vServeur.GetContext()
+                         vDemandes.Add(vContexte.Request.Url.AbsolutePath)
+                         Dim vOctets() As Byte = Text.Encoding.UTF8.GetBytes(vReponse)
+                         vContexte.Response.OutputStream.Write(vOctets, 0, vOctets.Length)
+                         vContexte.Response.Close()
+                     Loop
+                 End Sub)
     End Sub
 
     <Fact>
@@ -221,35 +237,19 @@ Public Class TestsCoolPixBar
         Dim vMain As fMain = fnMain()
         Dim vVu As New List(Of String)
 
-        For i As Integer = 1 To 2
-            fnPendantDialogue(Sub(vDialogue)
-                                  Dim vApropos As Apropos = vDialogue
-                                  vVu.Add(vApropos.Text & " / " & vApropos.lblNom.Text & " / " & vApropos.lblVersion.Text)
-                                  vApropos.btnOK.PerformClick()
-                              End Sub)
-            vMain.AProposDeCeLogicielToolStripMenuItem.PerformClick()
-        Next
+        fnPendantDialogue(Sub(vDialogue)
+                              Dim vApropos As Apropos = vDialogue
+                              vVu.Add(vApropos.Text & " / " & vApropos.lblNom.Text & " / " & vApropos.lblVersion.Text)
+                              vApropos.btnOK.PerformClick()
+                          End Sub)
+        vMain.AProposDeCeLogicielToolStripMenuItem.PerformClick()
+        vMain.AProposDeCeLogicielToolStripMenuItem.PerformClick()
 
         Assert.Equal(New String() {"A propos de ce logiciel / Cool Pix Bar / Version 1.0.0", "A propos de ce logiciel / Cool Pix Bar / Version 1.0.0"}, vVu)
     End Sub
 
-    ''' <summary>Answers one request with vReponse and notes the path asked.</summary>
-    Private Sub fnServeur(ByVal vReponse As String, ByVal vDemandes As List(Of String))
-        Dim vServeur As New Net.HttpListener
-        vServeur.Prefixes.Add("http://127.0.0.1:48123/")
-        vServeur.Start()
-        vAutres.Add(vServeur)
-        Task.Run(Sub()
-                     Dim vContexte As Net.HttpListenerContext = vServeur.GetContext()
-                     vDemandes.Add(vContexte.Request.Url.AbsolutePath)
-                     Dim vOctets() As Byte = Text.Encoding.UTF8.GetBytes(vReponse)
-                     vContexte.Response.OutputStream.Write(vOctets, 0, vOctets.Length)
-                     vContexte.Response.Close()
-                 End Sub)
-    End Sub
-
     <Fact>
-    Public Sub LiveUpdate_DemandeLAdresseDuReglageEtLaisseDemarrer()
+    Public Sub LiveUpdate_DemandeLAdresseDuReglageEtProposeSeulementPlusRecent()
         Dim vDemandes As New List(Of String)
         Dim vDialogues As New List(Of String)
         fnPendantDialogue(Sub(vDialogue)
@@ -259,28 +259,13 @@ Public Class TestsCoolPixBar
         fnServeur("100" & vbCrLf & "http://localhost:48123/", vDemandes)
 
         Cool_Pix_Bar.My.MySettings.Default("UrlLiveUpdate") = "http://127.0.0.1:48123/essai.txt"
+        fnLiveUpdate(99)
         fnLiveUpdate(100)
         Cool_Pix_Bar.My.MySettings.Default("UrlLiveUpdate") = "http://127.0.0.1:48124/aucun.txt"
         fnLiveUpdate(100)
         fnAttendre(300)
 
-        Assert.Equal(New String() {"/essai.txt"}, vDemandes)
-        Assert.Empty(vDialogues)
-    End Sub
-
-    <Fact>
-    Public Sub LiveUpdate_ProposeLaPageQuandLaVersionEstPlusRecente()
-        Dim vDemandes As New List(Of String)
-        Dim vDialogues As New List(Of String)
-        fnPendantDialogue(Sub(vDialogue)
-                              vDialogues.Add(vDialogue.Text)
-                              vDialogue.Close()
-                          End Sub)
-        fnServeur("101" & vbLf & "http://localhost:48123/", vDemandes)
-
-        Cool_Pix_Bar.My.MySettings.Default("UrlLiveUpdate") = "http://127.0.0.1:48123/version.txt"
-        fnLiveUpdate(100)
-
+        Assert.Equal(New String() {"/essai.txt", "/essai.txt"}, vDemandes)
         Assert.Equal(New String() {"Mise à jour"}, vDialogues)
     End Sub
 End Class
