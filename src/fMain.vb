@@ -79,7 +79,9 @@ Public Class fMain
         vPositionXY(0) = Control.MousePosition.X + 50
         vPositionXY(1) = Control.MousePosition.Y + 50
 
-        vCouleur = vCaptureEcran.GetPixel(vPositionXY(0), vPositionXY(1))
+        ' The capture starts at the virtual screen's corner, which lies left of or above 0;0 when a
+        ' monitor stands there.
+        vCouleur = vCaptureEcran.GetPixel(vPositionXY(0) - SystemInformation.VirtualScreen.X, vPositionXY(1) - SystemInformation.VirtualScreen.Y)
         fnMajCouleurs(vCouleur, vPositionXY(0), vPositionXY(1))
 
         'Couleur Loupe
@@ -88,7 +90,9 @@ Public Class fMain
 
         ' The square starts 30 pixels up and left of the sampled pixel, so that pixel sits at its
         ' centre.
-        My.Forms.fLoupe.PictureBox1.Image = vCaptureEcran.Clone(New Rectangle(vPositionXY(0) - 30, vPositionXY(1) - 30, 60, 60), Imaging.PixelFormat.DontCare)
+        Dim vImage As Image = My.Forms.fLoupe.PictureBox1.Image
+        My.Forms.fLoupe.PictureBox1.Image = vCaptureEcran.Clone(New Rectangle(vPositionXY(0) - SystemInformation.VirtualScreen.X - 30, vPositionXY(1) - SystemInformation.VirtualScreen.Y - 30, 60, 60), Imaging.PixelFormat.DontCare)
+        If vImage IsNot Nothing And vImage IsNot My.Forms.fLoupe.PictureBox1.Image Then vImage.Dispose()
 
         If My.Forms.fLoupe.Visible = False Then My.Forms.fLoupe.Visible = True
 
@@ -98,7 +102,8 @@ Public Class fMain
         Couleur.BackgroundImage = Nothing
 
         ' The screen is captured once per press, so everything sampled during the drag comes from
-        ' this frozen image.
+        ' this frozen image; the previous press's image is released first.
+        If vCaptureEcran IsNot Nothing Then vCaptureEcran.Dispose()
         vCaptureEcran = fnCapturerEcran(50)
         TimerAnalyse.Enabled = True
     End Sub

@@ -11,9 +11,9 @@ Module modMain
         Dim vBmp As System.Drawing.Bitmap = New System.Drawing.Bitmap(vEcran.Width + (vfnDecalage * 2), Windows.Forms.SystemInformation.VirtualScreen.Height + (vfnDecalage * 2))
         Dim vGr As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(vBmp)
 
-        ' Screen pixels land offset by vfnDecalage on both axes, leaving that border round the
-        ' capture; the bitmap is enlarged by twice the offset to hold it.
-        vGr.CopyFromScreen(0, 0, vfnDecalage, vfnDecalage, vEcran.Size)
+        ' The virtual screen's top-left corner lands at vfnDecalage on both axes, leaving that border
+        ' round the capture; the bitmap is enlarged by twice the offset to hold it.
+        vGr.CopyFromScreen(vEcran.X, vEcran.Y, vfnDecalage, vfnDecalage, vEcran.Size)
 
         vGr.Dispose()
         Return vBmp

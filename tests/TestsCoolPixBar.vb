@@ -139,6 +139,12 @@ Public Class TestsCoolPixBar
         fnEvenement(vMain.Couleur, "OnMouseUp")
         Assert.False(vMain.TimerAnalyse.Enabled)
         Assert.True(vLoupe.IsDisposed)
+
+        ' The next press releases the previous capture.
+        Dim vCapture As Bitmap = vCaptureEcran
+        fnEvenement(vMain.Couleur, "OnMouseDown")
+        fnEvenement(vMain.Couleur, "OnMouseUp")
+        Assert.Throws(Of ArgumentException)(Function() vCapture.Width)
     End Sub
 
     <Fact>
