@@ -163,7 +163,7 @@ Public Class fMain
         If vDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             With vDialog.Color
-                fnChoixRGB(.R, vDialog.Color.G, vDialog.Color.B)
+                fnChoixRGB(.R, .G, .B)
             End With
 
             Couleur.BackgroundImage = Nothing
