@@ -8,7 +8,7 @@ Module modMain
 
     Public Function fnCapturerEcran(Optional ByVal vfnDecalage As Integer = 50) As System.Drawing.Bitmap
         Dim vEcran As System.Drawing.Rectangle = Windows.Forms.SystemInformation.VirtualScreen
-        Dim vBmp As System.Drawing.Bitmap = New System.Drawing.Bitmap(vEcran.Width + (vfnDecalage * 2), Windows.Forms.SystemInformation.VirtualScreen.Height + (vfnDecalage * 2))
+        Dim vBmp As System.Drawing.Bitmap = New System.Drawing.Bitmap(vEcran.Width + (vfnDecalage * 2), vEcran.Height + (vfnDecalage * 2))
         Dim vGr As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(vBmp)
 
         ' The virtual screen's top-left corner lands at vfnDecalage on both axes, leaving that border
